@@ -1,0 +1,164 @@
+Public Class frmKompenzace
+    Public pubSoubor As String
+
+    Private Sub TimStart_Tick(sender As System.Object, e As System.EventArgs) Handles TimStart.Tick
+        ' Disabled first so the restore runs only once. The designer starts the form minimized,
+        ' and this tick restores it.
+        TimStart.Enabled = False
+
+        Me.WindowState = Windows.Forms.FormWindowState.Normal
+
+        Me.Focus()
+    End Sub
+
+    Private Sub picOtevri_Click(sender As System.Object, e As System.EventArgs) Handles picOtevri.Click
+        Try
+            OpenFileDialog.ShowDialog()
+
+            ' A name shorter than five characters, including an empty one, ends the action before
+            ' anything is loaded.
+            If Len(OpenFileDialog.FileName) < 5 Then Exit Sub
+
+            WB.Navigate(OpenFileDialog.FileName)
+            pubSoubor = OpenFileDialog.FileName
+            Me.Text = "Kompenzace - " & pubSoubor
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
+        End Try
+    End Sub
+
+    Private Sub picNovy_Click(sender As System.Object, e As System.EventArgs) Handles picNovy.Click
+        Try
+            Dim ZdrojSoubor As String
+
+            ZdrojSoubor = "c:\MIBEVEL\ElektroBasic\Data\kompenzace.exl"
+
+            SaveFileDialog.ShowDialog()
+
+            If Len(SaveFileDialog.FileName) < 5 Then Exit Sub
+
+            FileCopy(ZdrojSoubor, SaveFileDialog.FileName)
+            WB.Navigate(SaveFileDialog.FileName)
+            pubSoubor = SaveFileDialog.FileName
+            Me.Text = "Kompenzace - " & pubSoubor
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
+        End Try
+    End Sub
+
+    Private Sub picUloz_Click(sender As System.Object, e As System.EventArgs) Handles picUloz.Click
+        Try
+            ' The document is unloaded while the message is shown, then reloaded from pubSoubor.
+            WB.Navigate("")
+            MsgBox("Soubor je uložen.")
+
+            WB.Navigate(pubSoubor)
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
+        End Try
+    End Sub
+
+    Private Sub picUlozjako_Click(sender As System.Object, e As System.EventArgs) Handles picUlozjako.Click
+        Try
+            WB.ShowSaveAsDialog()
+            ' pubSoubor is cleared, so a later picUloz click reloads an empty path.
+            pubSoubor = ""
+            Me.Text = "Kompenzace"
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
+        End Try
+    End Sub
+
+    Private Sub txtKVAr_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtKVAr.KeyPress
+        TimVyp.Enabled = True
+    End Sub
+
+    Private Sub txtV_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtV.KeyPress
+        TimVyp.Enabled = True
+    End Sub
+
+    Private Sub vypocti()
+        Dim DB As String
+        Dim A, VOdpor As Single
+        Try
+            lblProud.Text = ""
+            lblPojistka.Text = ""
+            lblVodic.Text = ""
+
+            ' KeyPress fires before the key reaches the box, so this runs from the TimVyp tick.
+            ' Non-numeric or empty input throws, and the catch below clears all three labels.
+            ' Example: 10 kVAr at 400 V gives 10000 / 680 = 14.7 A.
+            A = (txtKVAr.Text * 1000) / (1.7 * txtV.Text)
+            lblProud.Text = "Proud: " & Format(A, "0.0") & " A"
+
+            DB = 0
+
+            VOdpor = 0
+            ' Thresholds must stay ascending, because the last true test wins. 14.7 A passes 14.5,
+            ' so 4 mm2.
+            If A >= 0 Then VOdpor = 1.5
+            If A > 7.5 Then VOdpor = 2.5
+            If A > 14.5 Then VOdpor = 4
+            If A > 18 Then VOdpor = 6
+            If A > 25 Then VOdpor = 10
+            If A > 32 Then VOdpor = 16
+            If A > 48 Then VOdpor = 25
+            If A > 58 Then VOdpor = 35
+            If A > 90 Then VOdpor = 50
+            ' Above 130 A, 999 marks no table entry, and the conductor label is blanked below.
+            If A > 130 Then VOdpor = 999
+            lblVodic.Text = "Slaněný Cu vodič: " & VOdpor & " mm2"
+
+            ' The fuse is chosen from 1.6 times the current: 14.7 A gives 23.5 A, which passes 20
+            ' but not 25, so 25 A.
+            A = A * 1.6
+            If A >= 0 Then DB = 2
+            If A > 2 Then DB = 4
+            If A > 4 Then DB = 6
+            If A > 6 Then DB = 8
+            If A > 8 Then DB = 10
+            If A > 10 Then DB = 12
+            If A > 12 Then DB = 16
+            If A > 16 Then DB = 20
+            If A > 20 Then DB = 25
+            If A > 25 Then DB = 32
+            If A > 32 Then DB = 40
+            If A > 40 Then DB = 50
+            If A > 50 Then DB = 63
+            If A > 63 Then DB = 80
+            If A > 80 Then DB = 100
+            If A > 100 Then DB = 125
+            If A > 125 Then DB = 160
+            If A > 160 Then DB = 200
+            If A > 200 Then DB = 225
+            If A > 225 Then DB = 250
+            If A > 250 Then DB = 315
+
+            lblPojistka.Text = "Pojistka gG-gL: " & DB & " A"
+
+            If VOdpor = 999 Then lblVodic.Text = ""
+
+        Catch ex As Exception
+            lblProud.Text = ""
+            lblPojistka.Text = ""
+            lblVodic.Text = ""
+        End Try
+    End Sub
+
+    Private Sub TimVyp_Tick(sender As System.Object, e As System.EventArgs) Handles TimVyp.Tick
+        TimVyp.Enabled = False
+        vypocti()
+    End Sub
+
+    Private Sub picTisk_Click(sender As System.Object, e As System.EventArgs) Handles picTisk.Click
+        Try
+            WB.Print()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
+        End Try
+    End Sub
+
+    Private Sub frmKompenzace_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class

@@ -1,0 +1,17 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Windows.Forms
+
+Module Modul
+    ''' <summary>
+    ''' Read once when the module is first used; needs an STA thread.
+    ''' </summary>
+    Public schranka As IDataObject = Clipboard.GetDataObject
+    Public pubCteni As Integer, pubInterval As Long
+    Public obsahschranky As Object, staryobsah As String
+    Public pubPruhl As Integer
+    Public pubMinim As Integer
+
+End Module 'Modul
