@@ -1,5 +1,10 @@
 Module JK2
 
+    ' Conversion factors of the protective element, set by the subs below from frmJK2's fields.
+    Public pubPJPTeplo, pubPJPKgG, pubPJPKgF1, pubPJPKgF, pubPJPKE2733, pubPJPMS, pubPJPvykon, pubPJPIJIT As Single
+    ' What frmJK2 hands back to frmpruvodce.
+    Public pubJKkabel, pubJKin, pubJKprvek, pubJKkabelSmall As String
+
     ''' <summary>
     ''' Ambient temperature correction in 5-degree steps, with 30 as the zero point. Text not in the
     ''' list leaves the previous pubPJPTeplo.

@@ -913,10 +913,10 @@ lblError:
             kk1 = 3
         End If
         ' kk1 is set by the last space found among the final ten characters of the element name,
-        ' and prvek is cut from the name's tail relative to that space. If no space is found, kk1
-        ' stays 0, Mid gets a negative length and throws, and every check below is skipped,
-        ' including the clipboard copy.
-        prvek = Mid(lblPrvek.Text, Len(lblPrvek.Text) - kk1, kk1 - 1)
+        ' and prvek is the kk1 - 1 characters after that space ("Jistič B 16" gives "16"). If no
+        ' space is found, kk1 stays 0, Mid gets a negative length and throws, and every check
+        ' below is skipped, including the clipboard copy.
+        prvek = Mid(lblPrvek.Text, Len(lblPrvek.Text) - kk1 + 2, kk1 - 1)
 
         If CSng(prvek) > abc Then
             picPozor3.Visible = True
