@@ -6,9 +6,11 @@ Imports System.Windows.Forms
 
 Module Modul
     ''' <summary>
-    ''' Read once when the module is first used; needs an STA thread.
+    ''' The clipboard as it is at this moment: each use asks anew. Needs an STA thread.
     ''' </summary>
-    Public schranka As IDataObject = Clipboard.GetDataObject
+    Public Function schranka() As IDataObject
+        Return Clipboard.GetDataObject
+    End Function
     'pubCteni: povoleni čtení schránky
     Public pubCteni As Integer, pubInterval As Long
     ' staryobsah: last clipboard text handled; a tick adds an entry only when the text differs.
