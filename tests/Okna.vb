@@ -32,6 +32,14 @@ Module Okna
     ''' <summary>Closes a message box, as its OK does.</summary>
     Public ReadOnly Zavri As Action(Of Form) = Sub(f) f.Close()
 
+    ''' <summary>Types the text into an input box and confirms it.</summary>
+    Public Function Zadej(ByVal text As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of TextBox).First().Text = text
+                   DirectCast(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
     ''' <summary>Lets the timers run until the condition holds, five seconds at most.</summary>
     Public Sub Cekej(ByVal podminka As Func(Of Boolean))
         Dim konec As Date = Now.AddSeconds(5)

@@ -72,10 +72,7 @@ Public Class PruvodceTests
     <Fact>
     Public Sub Pruvodce_NastavitelnyPrvek_IrNasobiVypinaciProudy()
         Using f As frmpruvodce = DoKroku7("7,5", Prvek("1", "2", "16"), "CYKY 4 x 16", "50")
-            Odpovez(Soubor("Výkonový jistič 63"), Sub(d)
-                                                        d.Controls.OfType(Of TextBox).First().Text = "50"
-                                                        DirectCast(d.AcceptButton, Button).PerformClick()
-                                                    End Sub)
+            Odpovez(Soubor("Výkonový jistič 63"), Zadej("50"))
             Klik(f.picVyber)
             Assert.Equal("Ir = 50 A", f.lblIr.Text)
             Assert.Equal("500", f.lblProud04.Text)

@@ -119,17 +119,11 @@ Public Class ClipBoxTests
 
     <Fact>
     Public Sub RychlostCteni_NejmeneSto_SpatnyVstupNicNemeni()
-        Odpovez(Sub(d)
-                    d.Controls.OfType(Of TextBox).First().Text = "50"
-                    DirectCast(d.AcceptButton, Button).PerformClick()
-                End Sub)
+        Odpovez(Zadej("50"))
         f.mnuRychlost.PerformClick()
         Assert.Equal(100, f.Timer.Interval)
         Assert.Equal("100", GetSetting("Obrotia", "ClipBox", "Interval"))
-        Odpovez(Sub(d)
-                    d.Controls.OfType(Of TextBox).First().Text = "rychle"
-                    DirectCast(d.AcceptButton, Button).PerformClick()
-                End Sub)
+        Odpovez(Zadej("rychle"))
         f.mnuRychlost.PerformClick()
         Assert.Equal(100, f.Timer.Interval)
         Assert.Equal("Rychlost čtení 100 ms", f.mnuRychlost.Text)
