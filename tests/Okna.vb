@@ -63,7 +63,8 @@ Module Okna
         Udalost(c, "OnGotFocus", EventArgs.Empty)
     End Sub
 
-    Private Sub Udalost(ByVal c As Control, ByVal metoda As String, ByVal e As EventArgs)
+    ''' <summary>Raises an event of the control through its protected On… method.</summary>
+    Public Sub Udalost(ByVal c As Control, ByVal metoda As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(metoda, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 

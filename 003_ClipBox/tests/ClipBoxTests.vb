@@ -77,7 +77,7 @@ Public Class ClipBoxTests
         f.mnuVseDoSchranky.PerformClick()
         Assert.Equal("b" & vbCrLf & "a" & vbCrLf, Clipboard.GetText())
         f.ListBox.Items(0).Selected = False
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ListBox, {New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)})
+        Udalost(f.ListBox, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
         Assert.Equal("a", Clipboard.GetText())
         Cekej(Function() f.Text.StartsWith("."))
         Assert.StartsWith(".", f.Text)
