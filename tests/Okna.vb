@@ -29,13 +29,29 @@ Module Okna
         t.Start()
     End Sub
 
+    ''' <summary>The title of the last window that Zavri closed.</summary>
+    Public Titulek As String
+
     ''' <summary>Closes a message box, as its OK does.</summary>
-    Public ReadOnly Zavri As Action(Of Form) = Sub(f) f.Close()
+    Public ReadOnly Zavri As Action(Of Form) = Sub(f)
+                                                   Titulek = f.Text
+                                                   f.Close()
+                                               End Sub
 
     ''' <summary>Types the text into an input box and confirms it.</summary>
     Public Function Zadej(ByVal text As String) As Action(Of Form)
         Return Sub(f)
                    f.Controls.OfType(Of TextBox).First().Text = text
+                   DirectCast(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Types the full name into a file dialog's name box and confirms it.</summary>
+    Public Function VyberSoubor(ByVal cesta As String) As Action(Of Form)
+        Return Sub(f)
+                   For Each c As ComboBox In f.Controls.OfType(Of ComboBox)
+                       If c.DropDownStyle <> ComboBoxStyle.DropDownList Then c.Text = cesta
+                   Next
                    DirectCast(f.AcceptButton, Button).PerformClick()
                End Sub
     End Function

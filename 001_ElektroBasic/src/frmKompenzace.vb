@@ -13,9 +13,9 @@ Public Class frmKompenzace
 
     Private Sub picOtevri_Click(sender As System.Object, e As System.EventArgs) Handles picOtevri.Click
         Try
-            OpenFileDialog.ShowDialog()
+            If OpenFileDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-            ' A name shorter than five characters, including an empty one, ends the action before
+            ' A cancelled dialog, or a name shorter than five characters, ends the action before
             ' anything is loaded.
             If Len(OpenFileDialog.FileName) < 5 Then Exit Sub
 
@@ -33,7 +33,7 @@ Public Class frmKompenzace
 
             ZdrojSoubor = "c:\MIBEVEL\ElektroBasic\Data\kompenzace.exl"
 
-            SaveFileDialog.ShowDialog()
+            If SaveFileDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
             If Len(SaveFileDialog.FileName) < 5 Then Exit Sub
 
@@ -48,7 +48,10 @@ Public Class frmKompenzace
 
     Private Sub picUloz_Click(sender As System.Object, e As System.EventArgs) Handles picUloz.Click
         Try
-            ' The document is unloaded while the message is shown, then reloaded from pubSoubor.
+            ' With no file known (none opened, or after Uložit jako) the sheet is saved as a new
+            ' file. Otherwise the document is unloaded while the message is shown, then reloaded
+            ' from pubSoubor.
+            If Len(pubSoubor) < 5 Then picUlozjako_Click(sender, e) : Exit Sub
             WB.Navigate("")
             MsgBox("Soubor je uložen.")
 
@@ -61,7 +64,8 @@ Public Class frmKompenzace
     Private Sub picUlozjako_Click(sender As System.Object, e As System.EventArgs) Handles picUlozjako.Click
         Try
             WB.ShowSaveAsDialog()
-            ' pubSoubor is cleared, so a later picUloz click reloads an empty path.
+            ' The sheet's new name is not known here, so pubSoubor is cleared and a later picUloz
+            ' click saves as a new file again.
             pubSoubor = ""
             Me.Text = "Kompenzace"
         Catch ex As Exception
@@ -133,10 +137,13 @@ Public Class frmKompenzace
             If A > 200 Then DB = 225
             If A > 225 Then DB = 250
             If A > 250 Then DB = 315
+            ' Above 315 A, 999 marks no fuse in the table, and the fuse label is blanked below.
+            If A > 315 Then DB = 999
 
             lblPojistka.Text = "Pojistka gG-gL: " & DB & " A"
 
             If VOdpor = 999 Then lblVodic.Text = ""
+            If DB = 999 Then lblPojistka.Text = ""
 
         Catch ex As Exception
             lblProud.Text = ""

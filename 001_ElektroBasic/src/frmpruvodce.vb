@@ -869,7 +869,7 @@ lblError:
                     If cmbCas.Text = "5" Then
                         lblZs1.Text = Format(230 / CSng(lblProud5.Text) * 0.6667, "0.000")
                     End If
-                Catch ex As Exception : lblZs.Text = ""
+                Catch ex As Exception : lblZs1.Text = ""
                 End Try
             End Try
 

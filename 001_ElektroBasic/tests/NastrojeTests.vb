@@ -23,6 +23,41 @@ Public Class NastrojeTests
     End Sub
 
     <Fact>
+    Public Sub Kompenzace_NovyOtevritUlozit_PraceSeNeztrati()
+        PruvodceTests.Nainstaluj()
+        Dim prace As String = IO.Path.GetFullPath("kompenzace práce.xls")
+        Dim druhy As String = IO.Path.GetFullPath("kompenzace druhý.xls")
+        IO.File.Delete(prace) : IO.File.Delete(druhy)
+        Using f As New frmKompenzace
+            f.Show()
+            Odpovez(VyberSoubor(prace))
+            Klik(f.picNovy)
+            Assert.StartsWith("<?xml", IO.File.ReadAllText(prace))
+            IO.File.WriteAllText(prace, "práce")
+            ' Nový cancelled does not copy the template over the earlier file.
+            Odpovez(Zavri)
+            Klik(f.picNovy)
+            Assert.Equal("práce", IO.File.ReadAllText(prace))
+            ' Otevřít cancelled does not load the earlier opened file again.
+            Odpovez(VyberSoubor(prace))
+            Klik(f.picOtevri)
+            Odpovez(VyberSoubor(druhy))
+            Klik(f.picNovy)
+            Odpovez(Zavri)
+            Klik(f.picOtevri)
+            Assert.Equal("Kompenzace - " & druhy, f.Text)
+        End Using
+        ' Uložit with no file known does not report the sheet saved.
+        Using f As New frmKompenzace
+            f.Show()
+            Titulek = ""
+            Odpovez(Zavri)
+            Klik(f.picUloz)
+            Assert.Equal("Chyba", Titulek)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Ucinnost_KazdyRadekDopocitaPrazdnePole()
         Using f As New frmUcinnost
             f.Show()

@@ -4,7 +4,14 @@
 Public Class PruvodceTests
 
     Public Sub New()
-        ' The element files come from the installer stand-in, in the folder the program runs in.
+        Nainstaluj()
+    End Sub
+
+    ''' <summary>
+    ''' The element files and the sheet template come from the installer stand-in, in the folder
+    ''' the program runs in.
+    ''' </summary>
+    Friend Shared Sub Nainstaluj()
         Dim koren As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         Do Until IO.Directory.Exists(IO.Path.Combine(koren.FullName, "stubs"))
             koren = koren.Parent
@@ -25,12 +32,7 @@ Public Class PruvodceTests
 
     ''' <summary>Types the file's full name into the file dialog and opens it.</summary>
     Private Shared Function Soubor(ByVal nazev As String) As Action(Of Form)
-        Return Sub(f)
-                   For Each c As Control In f.Controls
-                       If TypeOf c Is ComboBox AndAlso c.Text <> "Jisticí prvky" Then c.Text = IO.Path.GetFullPath("c:\MIBEVEL\ElektroBasic\Data") & "/Prvky/" & nazev
-                   Next
-                   DirectCast(f.AcceptButton, Button).PerformClick()
-               End Sub
+        Return VyberSoubor(IO.Path.GetFullPath("c:\MIBEVEL\ElektroBasic\Data") & "/Prvky/" & nazev)
     End Function
 
     ''' <summary>Steps 1 to 6: power, cosφ 0,85, the general element, cable, length, Zs0 0,2, 0,4 s.</summary>
