@@ -43,6 +43,8 @@ Public Class frmČSN3
         ' KeyPreview lets F1 reach the form even while the tree has focus.
         If e.KeyCode <> System.Windows.Forms.Keys.F1 Then Exit Sub
 
+        ' The choice is stored again once the file has been handed on, or has failed to open.
+        Dim výběr As String = GetSetting("VVQ", "csn3", "Výběr", "x")
         SaveSetting("VVQ", "csn3", "Výběr", "x") 'malá krása
         Dim pth As String
         Dim kód As String
@@ -55,16 +57,22 @@ Public Class frmČSN3
             cc = pth & "\Data\ČSN3320003\" & kód & ".rtf"
             If Len(cc) > 5 Then
                 Dim oDoc As Object
-                Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
                 oDoc = System.Diagnostics.Process.Start(cc)
+                ' Minimised only once the file has opened.
+                Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
+                If oDoc IsNot Nothing Then oDoc.Dispose()
             End If
         Catch
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
         End Try
+        SaveSetting("VVQ", "csn3", "Výběr", výběr)
 
     End Sub
 
     Private Sub frmČSN3_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
         Dim d As System.Object
+        ' With nothing selected the clipboard keeps what was copied elsewhere.
+        If RTFbox.SelectionLength = 0 Then Exit Sub
         Try
             d = RTFbox.SelectedText
             Clipboard.SetDataObject(d)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs V1 and V3 of a viewer, with the suite's VVQ pointing at this part's folder. The same
+''' Jobs V1 to V3 of a viewer, with the suite's VVQ pointing at this part's folder. The same
 ''' file serves 002 and 004: both trees start with AA1 under "Teplota okolí - AA".
 ''' </summary>
 Public Class VnejsiVlivyTests
@@ -17,9 +17,21 @@ Public Class VnejsiVlivyTests
             f.Strom.SelectedNode = skupina.Nodes(0)
             Assert.Equal("AA1" & vbLf & "Teplota okolí - AA", f.RTFbox.Text.Trim())
             Assert.Equal("AA1", GetSetting("VVQ", "csn3", "Výběr"))
+            ' F1 keeps the choice, and a file that does not open (no shell here) says so.
+            Titulek = ""
+            Odpovez(Zavri)
+            Udalost(f, "OnKeyDown", New KeyEventArgs(Keys.F1))
+            Assert.Equal("Chyba", Titulek)
+            Assert.Equal("AA1", GetSetting("VVQ", "csn3", "Výběr"))
+            Dim odchod As Reflection.MethodInfo = GetType(Form).GetMethod("OnDeactivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             f.RTFbox.Select(0, 3)
-            GetType(Form).GetMethod("OnDeactivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+            odchod.Invoke(f, {EventArgs.Empty})
             Assert.Equal("AA1", Clipboard.GetText())
+            ' With nothing selected the clipboard keeps what was copied elsewhere.
+            f.RTFbox.Select(0, 0)
+            Clipboard.SetText("jinde")
+            odchod.Invoke(f, {EventArgs.Empty})
+            Assert.Equal("jinde", Clipboard.GetText())
             f.Strom.SelectedNode = skupina
             Assert.Equal("", f.RTFbox.Text)
             Assert.Equal("x", GetSetting("VVQ", "csn3", "Výběr"))

@@ -38,6 +38,8 @@ Partial Public Class frmČSN3
     Private Sub frmČSN3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' KeyPreview is set, so F1 arrives here even while the tree has focus.
         If e.KeyCode <> Keys.F1 Then Exit Sub
+        ' The choice is stored again once the file has been handed on, or has failed to open.
+        Dim výběr As String = GetSetting("VVQ", "csn3", "Výběr", "x")
         SaveSetting("VVQ", "csn3", "Výběr", "x")
         Dim sj As String = GetSetting("Obrotia", "Apl", "VVQ")
         Try
@@ -45,15 +47,19 @@ Partial Public Class frmČSN3
             Dim name As String = Strom.SelectedNode.Text
             Dim fs As String = sj & "\Data\PNE3320002" & "\" & name & ".rtf"
             If Len(fs) > 5 Then
+                ' Opens the file in the program associated with .rtf, then minimises the window.
+                Process.Start(fs)?.Dispose()
                 Me.WindowState = FormWindowState.Minimized
-                ' Opens the file in the program associated with .rtf.
-                Process.Start(fs)
             End If
         Catch
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
         End Try
+        SaveSetting("VVQ", "csn3", "Výběr", výběr)
     End Sub
 
     Private Sub frmČSN3_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+        ' With nothing selected the clipboard keeps what was copied elsewhere.
+        If Me.RTFbox.SelectionLength = 0 Then Exit Sub
         Try : Clipboard.SetDataObject(Me.RTFbox.SelectedText) : Catch ex As Exception : End Try
     End Sub
 End Class
