@@ -205,6 +205,8 @@ Partial Public Class frmClipBox
                 ListBox.Items(policku).Checked = True
                 pozicevlist += 1
             Next
+            ' With all 50 entries ticked there is no place for the new text.
+            If pozicevlist > 49 Then Exit Sub
             ListBox.Items.Add(obsahschranky)
             pozicevlist += 1
             For policku = 0 To pozicepolicek
