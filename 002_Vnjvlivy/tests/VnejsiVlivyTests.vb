@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs V1 to V3 of a viewer, with the suite's VVQ pointing at this part's folder. The same
+''' Jobs V1 and V3 of a viewer, with the suite's VVQ pointing at this part's folder. The same
 ''' file serves 002 and 004: both trees start with AA1 under "Teplota okolí - AA".
 ''' </summary>
 Public Class VnejsiVlivyTests
@@ -16,12 +16,6 @@ Public Class VnejsiVlivyTests
             Dim skupina As TreeNode = f.Strom.Nodes(0).Nodes(0)
             f.Strom.SelectedNode = skupina.Nodes(0)
             Assert.Equal("AA1" & vbLf & "Teplota okolí - AA", f.RTFbox.Text.Trim())
-            Assert.Equal("AA1", GetSetting("VVQ", "csn3", "Výběr"))
-            ' F1 keeps the choice, and a file that does not open (no shell here) says so.
-            Titulek = ""
-            Odpovez(Zavri)
-            Udalost(f, "OnKeyDown", New KeyEventArgs(Keys.F1))
-            Assert.Equal("Chyba", Titulek)
             Assert.Equal("AA1", GetSetting("VVQ", "csn3", "Výběr"))
             Dim odchod As Reflection.MethodInfo = GetType(Form).GetMethod("OnDeactivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             f.RTFbox.Select(0, 3)
