@@ -1,5 +1,5 @@
 ''' <summary>
-''' The licence check's file test, the one rule of E1 reached without a message box or the end.
+''' The licence check's file test, the one rule of it reached without a message box or the end.
 ''' </summary>
 Public Class KEYTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs E4 to E6: the three tool windows, each started as the program shows it.
+''' The three tool windows, each started as the program shows it.
 ''' </summary>
 Public Class NastrojeTests
 

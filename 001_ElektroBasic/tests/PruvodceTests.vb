@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs E2 and E3: the cable wizard, with frmJK2 opened by it, as a user walks it.
+''' The cable wizard, with frmJK2 opened by it, as a user walks it.
 ''' </summary>
 Public Class PruvodceTests
 

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Jobs V1 and V3 of a viewer, with the suite's VVQ pointing at this part's folder. The same
-''' file serves 002 and 004: both trees start with AA1 under "Teplota okolí - AA".
+''' The tree and the clipboard copy of a viewer, with the suite's VVQ pointing at this part's
+''' folder. The same file serves 002 and 004: both trees start with AA1 under "Teplota okolí - AA".
 ''' </summary>
 Public Class VnejsiVlivyTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs C1 to C9 through frmClipBox as the program starts it, each test from empty settings.
+''' The clipboard history through frmClipBox as the program starts it, each test from empty settings.
 ''' </summary>
 Public Class ClipBoxTests
     Implements IDisposable
