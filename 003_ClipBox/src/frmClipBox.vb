@@ -62,12 +62,12 @@ Partial Public Class frmClipBox
                 ' Text of 3 characters or fewer counts as empty, so the "..." placeholder is never
                 ' loaded as an entry.
                 If Len(record) > 3 Then
-					'vyplní políèka clipboardem
+					'vyplní políčka clipboardem
 					ListBox.Items.Add(record)
 					' One item is added per pass, so clipitem is the new item's index.
 					ListBox.Items(clipitem).Checked = True
                 Else
-					'prázdná políèka
+					'prázdná políčka
 					ListBox.Items.Add("...")
 				End If
 
@@ -114,7 +114,7 @@ Partial Public Class frmClipBox
         SaveSetting("Obrotia", "ClipBox", "Výška", CStr(MyBase.Height))
         SaveSetting("Obrotia", "ClipBox", "Nahoře", CStr(MyBase.Top))
         SaveSetting("Obrotia", "ClipBox", "Vpravo", CStr(MyBase.Left))
-        'uložení obsahu clipoboardu
+        'uložení obsahu clipboardu
         ulozClip()
     End Sub
 
@@ -127,7 +127,7 @@ Partial Public Class frmClipBox
             smazpolozkyvreg()
             For clipitem = 0 To 49
                 If ListBox.Items(clipitem).Checked = True Then
-                    'pokud není políèko prázdné
+                    'pokud není políčko prázdné
                     SaveSetting("Obrotia", "ClipBox", "Clip" & CStr(rec), ListBox.Items(clipitem).Text)
                     ' rec advances only for ticked items, so keys stay contiguous. Example: ticked
                     ' items 2 and 7 are saved as Clip1 and Clip2.
@@ -151,7 +151,7 @@ Partial Public Class frmClipBox
 
 #End Region
 
-#Region "Schránka a ètení schránky"
+#Region "Schránka a čtení schránky"
 
     Private Sub Timer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer.Tick
 
@@ -187,11 +187,11 @@ Partial Public Class frmClipBox
         Try
             For policku = 0 To 49
                 If ListBox.Items(policku).Checked = True Then
-                    'pokud není políèko prázdné
+                    'pokud není políčko prázdné
                     vzorky(pozicevzorek) = ListBox.Items(policku).Text
                     pozicevzorek += 1
                 Else
-                    'prázdná políèka
+                    'prázdná políčka
                     policka(pozicepolicek) = ListBox.Items(policku).Text
                     pozicepolicek += 1
                 End If
@@ -245,7 +245,7 @@ Partial Public Class frmClipBox
 
     Private Sub mnuRychlost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRychlost.Click
 
-        'rychlost èítání schránky
+        'rychlost čítání schránky
         Try
             ' Cancel or non-numeric input fails the conversion, and nothing is changed.
             Dim odpoved As Double = CDbl(InputBox("Zadejte rychlost čtení (ms)", "Rychlost čtení", "500"))
@@ -421,8 +421,7 @@ Partial Public Class frmClipBox
     Private Sub NotifyIcon_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon.DoubleClick
         Try
             Me.WindowState = FormWindowState.Normal
-        Catch ex As Exception
-            ex = ex
+        Catch
         End Try
     End Sub
 
