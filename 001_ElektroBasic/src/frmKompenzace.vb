@@ -164,8 +164,4 @@ Public Class frmKompenzace
             MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Chyba")
         End Try
     End Sub
-
-    Private Sub frmKompenzace_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-
-    End Sub
 End Class

@@ -23,7 +23,7 @@ Public Class frmUcinnost
         If Not IsNumeric(u2.Text) Then Exit Sub
         If Not IsNumeric(v2.Text) Then Exit Sub
         ' Input = output / (efficiency / 100), e.g. 8.5 at 85 gives 10.00.
-        p2.Text = Format(CSng(v2.Text) / CSng((CSng(u2.Text) / 100)), "0.00")
+        p2.Text = Format(CSng(v2.Text) / (CSng(u2.Text) / 100), "0.00")
     End Sub
 
     Private Sub vypocti3() 'vykon-ucinnost
@@ -71,9 +71,5 @@ Public Class frmUcinnost
         vypocti1()
         vypocti2()
         vypocti3()
-    End Sub
-
-    Private Sub frmUcinnost_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
     End Sub
 End Class

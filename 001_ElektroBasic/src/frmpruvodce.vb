@@ -13,7 +13,7 @@ Public Class frmpruvodce
         TimStart.Enabled = False
         ' The form starts minimised. This one-shot tick after 1000 ms restores the Normal state
         ' and focuses the form.
-        Me.WindowState = 0
+        Me.WindowState = FormWindowState.Normal
         Me.Focus()
     End Sub
 
@@ -1072,15 +1072,8 @@ chyba:
     End Sub
 
     Private Sub cmdNap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNap.Click
-        Dim ff As String
-
-        ff = "c:\MIBEVEL\ElektroBasic\Data\"
-
         Process.Start("c:\MIBEVEL\ElektroBasic\Data\VYPOCTY\pruvodce.htm")
 
-    End Sub
-
-    Private Sub frmpruvodce_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
 End Class
