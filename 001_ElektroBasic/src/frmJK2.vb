@@ -12,7 +12,7 @@ Public Class frmJK2
 
     Private Sub vypocti()
         On Error GoTo lblError
-        Dim iz, k, DB As Single
+        Dim iz, k, jmenovity As Single
         Dim tabulka As String
         lblIz.Text = ""
         lblIn.Text = ""
@@ -59,8 +59,8 @@ Public Class frmJK2
 
         ' The element gets the biggest rating not above Iz · k · (1 − temperature correction).
         ' Example: Cu, three loaded, 2,5 mm², Jistič at 30 °C: 24 · 0.92 = 22.08 A gives 20 A.
-        For Each DB In New Single() {2, 4, 6, 8, 10, 12, 16, 20, 25, 32, 40, 50, 63, 80, 100, 125, 160, 200, 225, 250, 315}
-            If DB <= iz * k * (1 - pubPJPTeplo) Then lblIn.Text = "In = " & DB & " A"
+        For Each jmenovity In New Single() {2, 4, 6, 8, 10, 12, 16, 20, 25, 32, 40, 50, 63, 80, 100, 125, 160, 200, 225, 250, 315}
+            If jmenovity <= iz * k * (1 - pubPJPTeplo) Then lblIn.Text = "In = " & jmenovity & " A"
         Next
         Exit Sub
 lblError:

@@ -82,8 +82,8 @@ Public Class frmKompenzace
     End Sub
 
     Private Sub vypocti()
-        Dim DB As String
-        Dim A, VOdpor As Single
+        Dim Pojistka As String
+        Dim A, Prurez As Single
         Try
             lblProud.Text = ""
             lblPojistka.Text = ""
@@ -95,55 +95,55 @@ Public Class frmKompenzace
             A = (txtKVAr.Text * 1000) / (1.7 * txtV.Text)
             lblProud.Text = "Proud: " & Format(A, "0.0") & " A"
 
-            DB = 0
+            Pojistka = 0
 
-            VOdpor = 0
+            Prurez = 0
             ' Thresholds must stay ascending, because the last true test wins. 14.7 A passes 14.5,
             ' so 4 mm2.
-            If A >= 0 Then VOdpor = 1.5
-            If A > 7.5 Then VOdpor = 2.5
-            If A > 14.5 Then VOdpor = 4
-            If A > 18 Then VOdpor = 6
-            If A > 25 Then VOdpor = 10
-            If A > 32 Then VOdpor = 16
-            If A > 48 Then VOdpor = 25
-            If A > 58 Then VOdpor = 35
-            If A > 90 Then VOdpor = 50
+            If A >= 0 Then Prurez = 1.5
+            If A > 7.5 Then Prurez = 2.5
+            If A > 14.5 Then Prurez = 4
+            If A > 18 Then Prurez = 6
+            If A > 25 Then Prurez = 10
+            If A > 32 Then Prurez = 16
+            If A > 48 Then Prurez = 25
+            If A > 58 Then Prurez = 35
+            If A > 90 Then Prurez = 50
             ' Above 130 A, 999 marks no table entry, and the conductor label is blanked below.
-            If A > 130 Then VOdpor = 999
-            lblVodic.Text = "Slaněný Cu vodič: " & VOdpor & " mm2"
+            If A > 130 Then Prurez = 999
+            lblVodic.Text = "Slaněný Cu vodič: " & Prurez & " mm2"
 
             ' The fuse is chosen from 1.6 times the current: 14.7 A gives 23.5 A, which passes 20
             ' but not 25, so 25 A.
             A = A * 1.6
-            If A >= 0 Then DB = 2
-            If A > 2 Then DB = 4
-            If A > 4 Then DB = 6
-            If A > 6 Then DB = 8
-            If A > 8 Then DB = 10
-            If A > 10 Then DB = 12
-            If A > 12 Then DB = 16
-            If A > 16 Then DB = 20
-            If A > 20 Then DB = 25
-            If A > 25 Then DB = 32
-            If A > 32 Then DB = 40
-            If A > 40 Then DB = 50
-            If A > 50 Then DB = 63
-            If A > 63 Then DB = 80
-            If A > 80 Then DB = 100
-            If A > 100 Then DB = 125
-            If A > 125 Then DB = 160
-            If A > 160 Then DB = 200
-            If A > 200 Then DB = 225
-            If A > 225 Then DB = 250
-            If A > 250 Then DB = 315
+            If A >= 0 Then Pojistka = 2
+            If A > 2 Then Pojistka = 4
+            If A > 4 Then Pojistka = 6
+            If A > 6 Then Pojistka = 8
+            If A > 8 Then Pojistka = 10
+            If A > 10 Then Pojistka = 12
+            If A > 12 Then Pojistka = 16
+            If A > 16 Then Pojistka = 20
+            If A > 20 Then Pojistka = 25
+            If A > 25 Then Pojistka = 32
+            If A > 32 Then Pojistka = 40
+            If A > 40 Then Pojistka = 50
+            If A > 50 Then Pojistka = 63
+            If A > 63 Then Pojistka = 80
+            If A > 80 Then Pojistka = 100
+            If A > 100 Then Pojistka = 125
+            If A > 125 Then Pojistka = 160
+            If A > 160 Then Pojistka = 200
+            If A > 200 Then Pojistka = 225
+            If A > 225 Then Pojistka = 250
+            If A > 250 Then Pojistka = 315
             ' Above 315 A, 999 marks no fuse in the table, and the fuse label is blanked below.
-            If A > 315 Then DB = 999
+            If A > 315 Then Pojistka = 999
 
-            lblPojistka.Text = "Pojistka gG-gL: " & DB & " A"
+            lblPojistka.Text = "Pojistka gG-gL: " & Pojistka & " A"
 
-            If VOdpor = 999 Then lblVodic.Text = ""
-            If DB = 999 Then lblPojistka.Text = ""
+            If Prurez = 999 Then lblVodic.Text = ""
+            If Pojistka = 999 Then lblPojistka.Text = ""
 
         Catch ex As Exception
             lblProud.Text = ""

@@ -358,12 +358,12 @@ lblError:
 
     Private Sub kontrola1()
         On Error GoTo lblError
-        Dim abc As Single
+        Dim jmenovityProud As Single
         ' This drops the first four and last two characters of pubJKin and must leave a number.
         ' Otherwise the handler exits and picPozor1 keeps the False set by Krok3. A value of 0
         ' never raises the warning.
-        abc = Mid(pubJKin, 5, Len(pubJKin) - 6)
-        If abc < CSng(lblI.Text) And abc > 0 Then
+        jmenovityProud = Mid(pubJKin, 5, Len(pubJKin) - 6)
+        If jmenovityProud < CSng(lblI.Text) And jmenovityProud > 0 Then
             picPozor1.Visible = True
         Else
             picPozor1.Visible = False
@@ -398,19 +398,19 @@ lblError:
 
     Private Sub kontrola2()
         On Error GoTo lblError
-        Dim kk1 As String
-        Dim kk2 As String
-        Dim kk3 As String
-        Dim kk4 As String
-        kk1 = Mid(lblKabel.Text, 4, Len(lblKabel.Text) - 3)
-        kk2 = Mid(cmbKabel.Text, 10, 3)
-        kk3 = Mid(lblKabel.Text, 1, 1)
-        kk4 = Mid(cmbKabel.Text, 1, 1)
-        ' kk2 is read from character 10 of the cable name, which is the phase cross-section
+        Dim prurezJK As String
+        Dim prurezKabelu As String
+        Dim materialJK As String
+        Dim materialKabelu As String
+        prurezJK = Mid(lblKabel.Text, 4, Len(lblKabel.Text) - 3)
+        prurezKabelu = Mid(cmbKabel.Text, 10, 3)
+        materialJK = Mid(lblKabel.Text, 1, 1)
+        materialKabelu = Mid(cmbKabel.Text, 1, 1)
+        ' prurezKabelu is read from character 10 of the cable name, which is the phase cross-section
         ' ("1,5", "35 ", "120"). Multiplied by the parallel count, it must be at least the
         ' cross-section in lblKabel, and the first letters must match, since they distinguish CYKY
         ' from AYKY. A conversion error leaves picPozor2 as it was.
-        If (CSng(kk2) * CSng(cmbParal.Text) < CSng(kk1)) Or kk3 <> kk4 Then
+        If (CSng(prurezKabelu) * CSng(cmbParal.Text) < CSng(prurezJK)) Or materialJK <> materialKabelu Then
             picPozor2.Visible = True
         Else
             picPozor2.Visible = False
@@ -463,8 +463,8 @@ lblError:
 
         On Error GoTo lblError
         Dim par As Integer
-        Dim res As Double
-        Dim res2 As Double
+        Dim vodivost As Double
+        Dim zsNaKm As Double
         lblZs.Text = ""
         lblUbytek.Text = ""
         par = 0
@@ -498,164 +498,164 @@ lblError:
             cmbParal.Text = "1"
         End If
 
-        ' res scales with the phase cross-section only (4 x 1,5 → 84.0795 and 4 x 2,5 → 140.1325,
-        ' both 56.053 per mm²; aluminium rows use 34.7947 per mm²). Cables with a smaller fourth
-        ' conductor share res with the equal-core cable but have their own res2. Every entry must
-        ' match a cmbKabel item exactly.
+        ' vodivost scales with the phase cross-section only (4 x 1,5 → 84.0795 and 4 x 2,5 →
+        ' 140.1325, both 56.053 per mm²; aluminium rows use 34.7947 per mm²). Cables with a smaller
+        ' fourth conductor share vodivost with the equal-core cable but have their own zsNaKm. Every
+        ' entry must match a cmbKabel item exactly.
         Select Case cmbKabel.Text
             Case "CYKY 4 x 1,5"
-                res2 = 29.75
-                res = 84.0795
+                zsNaKm = 29.75
+                vodivost = 84.0795
             Case "CYKY 4 x 2,5"
-                res2 = 17.87
-                res = 140.1325
+                zsNaKm = 17.87
+                vodivost = 140.1325
             Case "CYKY 4 x 4"
-                res2 = 11.09
-                res = 224.212
+                zsNaKm = 11.09
+                vodivost = 224.212
             Case "CYKY 4 x 6"
-                res2 = 7.38
-                res = 336.318
+                zsNaKm = 7.38
+                vodivost = 336.318
             Case "CYKY 4 x 10"
-                res2 = 4.34
-                res = 560.53
+                zsNaKm = 4.34
+                vodivost = 560.53
             Case "CYKY 4 x 16"
-                res2 = 2.71
-                res = 896.848
+                zsNaKm = 2.71
+                vodivost = 896.848
             Case "CYKY 4 x 25"
-                res2 = 1.73
-                res = 1401.325
+                zsNaKm = 1.73
+                vodivost = 1401.325
             Case "CYKY 4 x 35"
-                res2 = 1.23
-                res = 1961.855
+                zsNaKm = 1.23
+                vodivost = 1961.855
             Case "CYKY 3 x 35 + 16"
-                res2 = 1.97
-                res = 1961.855
+                zsNaKm = 1.97
+                vodivost = 1961.855
             Case "CYKY 3 x 35 + 25"
-                res2 = 1.48
-                res = 1961.855
+                zsNaKm = 1.48
+                vodivost = 1961.855
             Case "CYKY 4 x 50"
-                res2 = 0.87
-                res = 2802.65
+                zsNaKm = 0.87
+                vodivost = 2802.65
             Case "CYKY 3 x 50 + 25"
-                res2 = 1.3
-                res = 2802.65
+                zsNaKm = 1.3
+                vodivost = 2802.65
             Case "CYKY 3 x 50 + 35"
-                res2 = 1.05
-                res = 2802.65
+                zsNaKm = 1.05
+                vodivost = 2802.65
             Case "CYKY 4 x 70"
-                res2 = 0.62
-                res = 3923.71
+                zsNaKm = 0.62
+                vodivost = 3923.71
             Case "CYKY 3 x 70 + 35"
-                res2 = 0.925
-                res = 3923.71
+                zsNaKm = 0.925
+                vodivost = 3923.71
             Case "CYKY 3 x 70 + 50"
-                res2 = 0.74
-                res = 3923.71
+                zsNaKm = 0.74
+                vodivost = 3923.71
             Case "CYKY 3 x 95 + 50"
-                res2 = 0.665
-                res = 5325.035
+                zsNaKm = 0.665
+                vodivost = 5325.035
             Case "CYKY 3 x 120 + 50"
-                res2 = 0.625
-                res = 6726.36
+                zsNaKm = 0.625
+                vodivost = 6726.36
             Case "CYKY 3 x 120 + 70"
-                res2 = 0.5
-                res = 6726.36
+                zsNaKm = 0.5
+                vodivost = 6726.36
             Case "CYKY 3 x 150 + 70"
-                res2 = 0.46
-                res = 8407.95
+                zsNaKm = 0.46
+                vodivost = 8407.95
             Case "CYKY 3 x 185 + 95"
-                res2 = 0.36
-                res = 10369.805
+                zsNaKm = 0.36
+                vodivost = 10369.805
             Case "CYKY 3 x 240 + 120"
-                res2 = 0.28
-                res = 13452.72
+                zsNaKm = 0.28
+                vodivost = 13452.72
             Case "AYKY 4 x 2,5"
-                res2 = 28.79
-                res = 86.98675
+                zsNaKm = 28.79
+                vodivost = 86.98675
             Case "AYKY 4 x 4"
-                res2 = 17.59
-                res = 139.1798
+                zsNaKm = 17.59
+                vodivost = 139.1798
             Case "AYKY 4 x 6"
-                res2 = 11.99
-                res = 208.7682
+                zsNaKm = 11.99
+                vodivost = 208.7682
             Case "AYKY 4 x 10"
-                res2 = 7.18
-                res = 347.947
+                zsNaKm = 7.18
+                vodivost = 347.947
             Case "AYKY 4 x 16"
-                res2 = 4.48
-                res = 556.7152
+                zsNaKm = 4.48
+                vodivost = 556.7152
             Case "AYKY 4 x 25"
-                res2 = 2.86
-                res = 869.8675
+                zsNaKm = 2.86
+                vodivost = 869.8675
             Case "AYKY 4 x 35"
-                res2 = 2.04
-                res = 1217.8145
+                zsNaKm = 2.04
+                vodivost = 1217.8145
             Case "AYKY 3 x 35 + 16"
-                res2 = 3.26
-                res = 1217.8145
+                zsNaKm = 3.26
+                vodivost = 1217.8145
             Case "AYKY 3 x 35 + 25"
-                res2 = 2.45
-                res = 1217.8145
+                zsNaKm = 2.45
+                vodivost = 1217.8145
             Case "AYKY 4 x 50"
-                res2 = 1.44
-                res = 1739.735
+                zsNaKm = 1.44
+                vodivost = 1739.735
             Case "AYKY 3 x 50 + 25"
-                res2 = 2.15
-                res = 1739.735
+                zsNaKm = 2.15
+                vodivost = 1739.735
             Case "AYKY 3 x 50 + 35"
-                res2 = 1.74
-                res = 1739.735
+                zsNaKm = 1.74
+                vodivost = 1739.735
             Case "AYKY 4 x 70"
-                res2 = 1.02
-                res = 2435.629
+                zsNaKm = 1.02
+                vodivost = 2435.629
             Case "AYKY 3 x 70 + 35"
-                res2 = 1.53
-                res = 2435.629
+                zsNaKm = 1.53
+                vodivost = 2435.629
             Case "AYKY 3 x 70 + 50"
-                res2 = 1.23
-                res = 2435.629
+                zsNaKm = 1.23
+                vodivost = 2435.629
             Case "AYKY 4 x 95"
-                res2 = 0.76
-                res = 3305.4965
+                zsNaKm = 0.76
+                vodivost = 3305.4965
             Case "AYKY 3 x 95 + 50"
-                res2 = 1.1
-                res = 3305.4965
+                zsNaKm = 1.1
+                vodivost = 3305.4965
             Case "AYKY 3 x 95 + 70"
-                res2 = 0.89
-                res = 3305.4965
+                zsNaKm = 0.89
+                vodivost = 3305.4965
             Case "AYKY 3 x 120 + 50"
-                res2 = 1.03
-                res = 4175.364
+                zsNaKm = 1.03
+                vodivost = 4175.364
             Case "AYKY 3 x 120 + 70"
-                res2 = 0.82
-                res = 4175.364
+                zsNaKm = 0.82
+                vodivost = 4175.364
             Case "AYKY 3 x 150 + 70"
-                res2 = 0.76
-                res = 5219.205
+                zsNaKm = 0.76
+                vodivost = 5219.205
             Case "AYKY 3 x 185 + 95"
-                res2 = 0.59
-                res = 6437.0195
+                zsNaKm = 0.59
+                vodivost = 6437.0195
             Case "AYKY 3 x 240 + 120"
-                res2 = 0.47
-                res = 8350.728
+                zsNaKm = 0.47
+                vodivost = 8350.728
             Case Else
                 ' An unlisted cable name makes these assignments throw, so the handler exits with
                 ' lblZs and lblUbytek left empty from the clearing above.
-                res2 = "xxx"
-                res = "xxx"
+                zsNaKm = "xxx"
+                vodivost = "xxx"
         End Select
-        ' Zs = res2 · length in km / parallel count + Zs0. Example: CYKY 4 x 2,5, 50 m, one cable,
+        ' Zs = zsNaKm · length in km / parallel count + Zs0. Example: CYKY 4 x 2,5, 50 m, one cable,
         ' Zs0 0,2 gives 17.87 · 0.05 + 0.2 = 1.094 Ω. The text-to-number conversions follow the
         ' current culture, so a decimal comma is expected.
-        lblZs.Text = Format(((res2 * (txtM.Text / 1000)) / cmbParal.Text + CSng(txtZs0.Text)), "0.000")
+        lblZs.Text = Format(((zsNaKm * (txtM.Text / 1000)) / cmbParal.Text + CSng(txtZs0.Text)), "0.000")
 
-        Dim abc As Double
-        abc = lblI.Text
+        Dim proud As Double
+        proud = lblI.Text
 
         Dim u1 As Double
         Dim u2 As Double
 
-        u1 = 1.732 * txtM.Text * abc / res / cmbParal.Text
+        u1 = 1.732 * txtM.Text * proud / vodivost / cmbParal.Text
         u2 = u1 * 1.14
         lblUbytek.Text = Format(u2 / 4, "0.0")
         Exit Sub
@@ -709,16 +709,16 @@ lblError:
                 picPozor6.Visible = False
 
 
+                Dim slozka As String
                 Dim nazev As String
-                Dim nazevL As String
                 Dim prvek As String
-                Dim xu As Integer
-                Dim aa As String
-                nazev = "c:\MIBEVEL\ElektroBasic\Data\Prvky\"
+                Dim delka As Integer
+                Dim znak As String
+                slozka = "c:\MIBEVEL\ElektroBasic\Data\Prvky\"
                 OpenFileDialog.DefaultExt = ""
                 OpenFileDialog.AddExtension = True
                 OpenFileDialog.Filter = "Jisticí prvky|"
-                OpenFileDialog.InitialDirectory = nazev
+                OpenFileDialog.InitialDirectory = slozka
                 OpenFileDialog.Multiselect = False
                 OpenFileDialog.Title = "Vyberte jisticí prvek"
                 OpenFileDialog.ValidateNames = True
@@ -729,16 +729,16 @@ lblError:
                 If Len(OpenFileDialog.FileName) < 5 Then
                     Exit Sub
                 End If
-                xu = Len(OpenFileDialog.FileName)
-                aa = Mid(OpenFileDialog.FileName, xu - 3, 1)
-                If aa = "." Then
+                delka = Len(OpenFileDialog.FileName)
+                znak = Mid(OpenFileDialog.FileName, delka - 3, 1)
+                If znak = "." Then
                     Exit Sub
                 End If
 
-                ' This assumes the chosen file lies under nazev. The subfolder separator becomes
+                ' This assumes the chosen file lies under slozka. The subfolder separator becomes
                 ' "_", so kontrola7 can read the rating from the end of the name.
-                nazevL = OpenFileDialog.FileName.Remove(0, Len(nazev))
-                lblPrvek.Text = nazevL.Replace("\", "_")
+                nazev = OpenFileDialog.FileName.Remove(0, Len(slozka))
+                lblPrvek.Text = nazev.Replace("\", "_")
                 FileOpen(79, OpenFileDialog.FileName, OpenMode.Input)
                 prvek = LineInput(79)
                 prvek = LineInput(79)
@@ -882,43 +882,43 @@ lblError:
 
     Private Sub kontrola7()
         On Error GoTo lblError
-        Dim abc As Single
+        Dim jmenovityProud As Single
         Dim prvek As String
-        Dim kk1 As Integer
-        abc = Mid(pubJKin, 5, Len(pubJKin) - 6)
+        Dim odMezery As Integer
+        jmenovityProud = Mid(pubJKin, 5, Len(pubJKin) - 6)
         prvek = ""
-        kk1 = 0
+        odMezery = 0
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 9, 1) = " " Then
-            kk1 = 10
+            odMezery = 10
         End If
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 8, 1) = " " Then
-            kk1 = 9
+            odMezery = 9
         End If
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 7, 1) = " " Then
-            kk1 = 8
+            odMezery = 8
         End If
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 6, 1) = " " Then
-            kk1 = 7
+            odMezery = 7
         End If
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 5, 1) = " " Then
-            kk1 = 6
+            odMezery = 6
         End If
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 4, 1) = " " Then
-            kk1 = 5
+            odMezery = 5
         End If
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 3, 1) = " " Then
-            kk1 = 4
+            odMezery = 4
         End If
         If Mid(lblPrvek.Text, Len(lblPrvek.Text) - 2, 1) = " " Then
-            kk1 = 3
+            odMezery = 3
         End If
-        ' kk1 is set by the last space found among the final ten characters of the element name,
-        ' and prvek is the kk1 - 1 characters after that space ("Jistič B 16" gives "16"). If no
-        ' space is found, kk1 stays 0, Mid gets a negative length and throws, and every check
-        ' below is skipped, including the clipboard copy.
-        prvek = Mid(lblPrvek.Text, Len(lblPrvek.Text) - kk1 + 2, kk1 - 1)
+        ' odMezery is set by the last space found among the final ten characters of the element
+        ' name, and prvek is the odMezery - 1 characters after that space ("Jistič B 16" gives
+        ' "16"). If no space is found, odMezery stays 0, Mid gets a negative length and throws, and
+        ' every check below is skipped, including the clipboard copy.
+        prvek = Mid(lblPrvek.Text, Len(lblPrvek.Text) - odMezery + 2, odMezery - 1)
 
-        If CSng(prvek) > abc Then
+        If CSng(prvek) > jmenovityProud Then
             picPozor3.Visible = True
         Else
             picPozor3.Visible = False
@@ -939,11 +939,11 @@ lblError:
 
         ' Ir
         If Len(lblIr.Text) > 6 And lblIr.Visible = True Then
-            Dim xx As String
+            Dim nastavenyIr As String
             ' This strips the 5-character "Ir = " prefix and the 2-character " A" suffix. Example:
             ' "Ir = 63 A" gives "63".
-            xx = Mid(lblIr.Text, 6, Len(lblIr.Text) - 7)
-            If CSng(xx) < CSng(lblI.Text) Then
+            nastavenyIr = Mid(lblIr.Text, 6, Len(lblIr.Text) - 7)
+            If CSng(nastavenyIr) < CSng(lblI.Text) Then
                 picPozor6.Visible = True
             Else
                 picPozor6.Visible = False
@@ -1053,9 +1053,9 @@ lblError:
         ' than holding an older summary.
         Clipboard.Clear()
 
-        Dim aa As String = ""
+        Dim souhrn As String = ""
 
-        aa = "Připojení motoru 3 x 400 V" & vbCrLf & "Výkon: " & txtP.Text & " kW" & vbCrLf & _
+        souhrn = "Připojení motoru 3 x 400 V" & vbCrLf & "Výkon: " & txtP.Text & " kW" & vbCrLf & _
         "cosφ: " & txtCosFi.Text & vbCrLf & "Proud: " & lblI.Text & " A" & vbCrLf & vbCrLf & vbCrLf & _
         "ROZVÁDĚČ" & vbCrLf & vbCrLf & "Jisticí prvek (obecně): " & lblPrvekObec.Text & vbCrLf & "Jisticí prvek konkrétně: " & _
         lblPrvek.Text & "     " & lblIr.Text & "     vypíná v čase " & cmbCas.Text & " s" & vbCrLf & "Zs0 (v rozváděči): " & txtZs0.Text & " Ω" & _
@@ -1063,7 +1063,7 @@ lblError:
         "     délka: " & txtM.Text & " m" & vbCrLf & vbCrLf & vbCrLf & "Na konci vedení (u motoru): " & vbCrLf & "Zs: " & lblZs.Text & _
         " Ω" & vbCrLf & "Úbytek napětí: " & lblUbytek.Text & " %"
 
-        Clipboard.SetText(aa)
+        Clipboard.SetText(souhrn)
 
         Exit Sub
 chyba:
