@@ -20,13 +20,13 @@ Public Class frmČSN3
 		
 		Try
 			If Strom.SelectedNode Is Nothing Then Exit Sub
-			Dim cc As String
+			Dim soubor As String
 			kód = Strom.SelectedNode.Text
 			' The path comes from the node text, e.g. "AA1" gives pth\Data\ČSN3320003\AA1.rtf. A
 			' group node with no such file makes LoadFile throw, which clears the pane.
-			cc = pth & "\Data\ČSN3320003\" & kód & ".rtf"
-			If Len(cc) > 5 Then
-				RTFbox.LoadFile(cc)
+			soubor = pth & "\Data\ČSN3320003\" & kód & ".rtf"
+			If Len(soubor) > 5 Then
+				RTFbox.LoadFile(soubor)
 				SaveSetting("VVQ", "csn3", "Výběr", kód)
 				Exit Sub
 			End If
@@ -52,12 +52,12 @@ Public Class frmČSN3
 
         Try
             If Strom.SelectedNode Is Nothing Then Exit Sub
-            Dim cc As String
+            Dim soubor As String
             kód = Strom.SelectedNode.Text
-            cc = pth & "\Data\ČSN3320003\" & kód & ".rtf"
-            If Len(cc) > 5 Then
+            soubor = pth & "\Data\ČSN3320003\" & kód & ".rtf"
+            If Len(soubor) > 5 Then
                 Dim oDoc As Object
-                oDoc = System.Diagnostics.Process.Start(cc)
+                oDoc = System.Diagnostics.Process.Start(soubor)
                 ' Minimised only once the file has opened.
                 Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
                 If oDoc IsNot Nothing Then oDoc.Dispose()
@@ -70,12 +70,10 @@ Public Class frmČSN3
     End Sub
 
     Private Sub frmČSN3_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
-        Dim d As System.Object
         ' With nothing selected the clipboard keeps what was copied elsewhere.
         If RTFbox.SelectionLength = 0 Then Exit Sub
         Try
-            d = RTFbox.SelectedText
-            Clipboard.SetDataObject(d)
+            Clipboard.SetDataObject(RTFbox.SelectedText)
         Catch ex As Exception
         End Try
     End Sub

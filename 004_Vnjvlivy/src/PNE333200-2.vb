@@ -16,15 +16,15 @@ Partial Public Class frmČSN3
         ' Reset to "x" first, so an early exit or a failed load never leaves an earlier code
         ' stored as the selection.
         SaveSetting("VVQ", "csn3", "Výběr", "x")
-        Dim sj As String = GetSetting("Obrotia", "Apl", "VVQ")
+        Dim pth As String = GetSetting("Obrotia", "Apl", "VVQ")
         Try
             If Strom.SelectedNode Is Nothing Then Exit Sub
             Dim name As String = Strom.SelectedNode.Text
             ' For example, node "AA1" gives <folder>\Data\PNE3320002\AA1.rtf; a missing file
             ' throws and the Catch clears the box.
-            Dim fs As String = sj & "\Data\PNE3320002" & "\" & name & ".rtf"
-            If Len(fs) > 5 Then
-                Me.RTFbox.LoadFile(fs)
+            Dim soubor As String = pth & "\Data\PNE3320002\" & name & ".rtf"
+            If Len(soubor) > 5 Then
+                Me.RTFbox.LoadFile(soubor)
                 SaveSetting("VVQ", "csn3", "Výběr", name)
             Else
                 SaveSetting("VVQ", "csn3", "Výběr", "x")
@@ -41,14 +41,14 @@ Partial Public Class frmČSN3
         ' The choice is stored again once the file has been handed on, or has failed to open.
         Dim výběr As String = GetSetting("VVQ", "csn3", "Výběr", "x")
         SaveSetting("VVQ", "csn3", "Výběr", "x")
-        Dim sj As String = GetSetting("Obrotia", "Apl", "VVQ")
+        Dim pth As String = GetSetting("Obrotia", "Apl", "VVQ")
         Try
             If Strom.SelectedNode Is Nothing Then Exit Sub
             Dim name As String = Strom.SelectedNode.Text
-            Dim fs As String = sj & "\Data\PNE3320002" & "\" & name & ".rtf"
-            If Len(fs) > 5 Then
+            Dim soubor As String = pth & "\Data\PNE3320002\" & name & ".rtf"
+            If Len(soubor) > 5 Then
                 ' Opens the file in the program associated with .rtf, then minimises the window.
-                Process.Start(fs)?.Dispose()
+                Process.Start(soubor)?.Dispose()
                 Me.WindowState = FormWindowState.Minimized
             End If
         Catch
