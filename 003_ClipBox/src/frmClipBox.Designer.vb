@@ -27,14 +27,14 @@ Partial Public Class frmClipBox
     Friend WithEvents mnuMinim As System.Windows.Forms.MenuItem
     Friend WithEvents TimProgress As System.Windows.Forms.Timer
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents mnuKOnec As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuKonec As System.Windows.Forms.MenuItem
     Private WithEvents NotifyIcon As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenu As System.Windows.Forms.ContextMenu
     Friend WithEvents cmnuOznačit As System.Windows.Forms.MenuItem
     Friend WithEvents cmnuOdznačit As System.Windows.Forms.MenuItem
     Friend WithEvents cmnuSmazat As System.Windows.Forms.MenuItem
     Friend WithEvents cmnuSmazatVyber As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
+    Friend WithEvents cmnuKonec As System.Windows.Forms.MenuItem
     Friend WithEvents cmnuVypCteni As System.Windows.Forms.MenuItem
     Friend WithEvents cmnuMinimalizovat As System.Windows.Forms.MenuItem
     Friend WithEvents mnuCtení As System.Windows.Forms.MenuItem
@@ -67,7 +67,7 @@ Partial Public Class frmClipBox
         Me.MenuItem4 = New System.Windows.Forms.MenuItem
         Me.mnuNapoveda = New System.Windows.Forms.MenuItem
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.mnuKOnec = New System.Windows.Forms.MenuItem
+        Me.mnuKonec = New System.Windows.Forms.MenuItem
         Me.ListBox = New System.Windows.Forms.ListView
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader
         Me.TimProgress = New System.Windows.Forms.Timer(Me.components)
@@ -81,7 +81,7 @@ Partial Public Class frmClipBox
         Me.cmnuVypCteni = New System.Windows.Forms.MenuItem
         Me.cmnuMinimalizovat = New System.Windows.Forms.MenuItem
         Me.MenuItem6 = New System.Windows.Forms.MenuItem
-        Me.MenuItem8 = New System.Windows.Forms.MenuItem
+        Me.cmnuKonec = New System.Windows.Forms.MenuItem
         Me.SuspendLayout()
         '
         'Timer
@@ -101,7 +101,7 @@ Partial Public Class frmClipBox
         'mnuUprava
         '
         Me.mnuUprava.Index = 1
-        Me.mnuUprava.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuVseOznacit, Me.mnuVseOdznacit, Me.mnuVseSmaz, Me.mnuSmazVyber, Me.MenuItem3, Me.mnuCtení, Me.mnuMinim, Me.MenuItem7, Me.mnuRychlost, Me.MenuItem4, Me.mnuNapoveda, Me.MenuItem1, Me.mnuKOnec})
+        Me.mnuUprava.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuVseOznacit, Me.mnuVseOdznacit, Me.mnuVseSmaz, Me.mnuSmazVyber, Me.MenuItem3, Me.mnuCtení, Me.mnuMinim, Me.MenuItem7, Me.mnuRychlost, Me.MenuItem4, Me.mnuNapoveda, Me.MenuItem1, Me.mnuKonec})
         Me.mnuUprava.Text = "Úpravy"
         '
         'mnuVseOznacit
@@ -164,10 +164,10 @@ Partial Public Class frmClipBox
         Me.MenuItem1.Index = 11
         Me.MenuItem1.Text = "-"
         '
-        'mnuKOnec
+        'mnuKonec
         '
-        Me.mnuKOnec.Index = 12
-        Me.mnuKOnec.Text = "Konec"
+        Me.mnuKonec.Index = 12
+        Me.mnuKonec.Text = "Konec"
         '
         'ListBox
         '
@@ -199,7 +199,7 @@ Partial Public Class frmClipBox
         '
         'ContextMenu
         '
-        Me.ContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.cmnuOznačit, Me.cmnuOdznačit, Me.cmnuSmazat, Me.cmnuSmazatVyber, Me.MenuItem2, Me.cmnuVypCteni, Me.cmnuMinimalizovat, Me.MenuItem6, Me.MenuItem8})
+        Me.ContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.cmnuOznačit, Me.cmnuOdznačit, Me.cmnuSmazat, Me.cmnuSmazatVyber, Me.MenuItem2, Me.cmnuVypCteni, Me.cmnuMinimalizovat, Me.MenuItem6, Me.cmnuKonec})
         '
         'cmnuOznačit
         '
@@ -241,10 +241,10 @@ Partial Public Class frmClipBox
         Me.MenuItem6.Index = 7
         Me.MenuItem6.Text = "-"
         '
-        'MenuItem8
+        'cmnuKonec
         '
-        Me.MenuItem8.Index = 8
-        Me.MenuItem8.Text = "Konec"
+        Me.cmnuKonec.Index = 8
+        Me.cmnuKonec.Text = "Konec"
         '
         'frmClipBox
         '

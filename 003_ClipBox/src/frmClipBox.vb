@@ -383,7 +383,7 @@ Partial Public Class frmClipBox
 
     End Sub
 
-    Private Sub mnuKOnec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuKOnec.Click
+    Private Sub mnuKonec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuKonec.Click
         ' Saves size, position and ticked entries before the application exits.
         frmClipBox_Closed(sender, e)
         Application.Exit()
@@ -405,8 +405,8 @@ Partial Public Class frmClipBox
         mnuSmazVyber_Click(sender, e)
     End Sub
 
-    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        mnuKOnec_Click(sender, e)
+    Private Sub cmnuKonec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuKonec.Click
+        mnuKonec_Click(sender, e)
     End Sub
 
     Private Sub cmnuVypCteni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuVypCteni.Click
